@@ -1,0 +1,200 @@
+Imports System.IO
+Imports System.Net
+Imports Microsoft.Win32
+Public Class LogIn
+
+
+    Private Sub LogInButton_Click(sender As Object, e As EventArgs) Handles LogInButton.Click
+        Try
+            If My.Computer.Network.IsAvailable Then
+
+
+                If UserNameText.Text = "" Then
+                    ErrorProvider1.SetError(UserNameText, "Empty User Name")
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(UserNameText, "")
+                End If
+                If PasswordText.Text = "" Then
+                    ErrorProvider1.SetError(PasswordText, "Empty Password")
+                    Exit Sub
+                Else
+                    ErrorProvider1.SetError(PasswordText, "")
+                End If
+
+                Dim macaddress As String = getMacAddress()
+                If macaddress <> "" Then
+
+                    UsersTableAdapter.RetUser(StockMarketDataSet.Users, Replace(UserNameText.Text, "'", "''"), Replace(PasswordText.Text, "'", "''"), "")
+                    Dim view As DataRow() = StockMarketDataSet.Users.Select("UserName = '" & Replace(UserNameText.Text, "'", "''") & "' and Password = '" & Replace(PasswordText.Text, "'", "''") & "'")
+
+
+                    If view.Count > 0 Then
+
+
+                        If view(0)("IsActive") Then
+                            MainForm.userid = view(0)("ID")
+                            MainForm.userrole = view(0)("IsAdmin")
+                            If SavePassCheck.Checked Then
+                                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", UserNameText.Text)
+                                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", PasswordText.Text)
+                            Else
+                                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", "")
+                                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "")
+                            End If
+                            MainForm.Show()
+                            Me.Dispose()
+
+                        Else
+                            MsgBox("Your account is not active!" & vbNewLine & "Please contact our support team", MsgBoxStyle.Critical, "Not Activated")
+                        End If
+
+                    Else
+                        MsgBox("Invalid User Name or Password!", MsgBoxStyle.Critical, "Error")
+
+                    End If
+                Else
+                    MsgBox("Invalid Mac Address, Please contact the support team!", MsgBoxStyle.Critical, "Invalid Mac Address")
+                End If
+
+
+            Else
+                MsgBox("Cannot connect to the network, Please check your netwrok!", MsgBoxStyle.Critical, "Invalid connection")
+            End If
+
+        Catch ex As Exception
+            ErrorModule.Errormsg(ex, sender, Me)
+        End Try
+
+    End Sub
+    Public Function getMacAddress()
+        Dim nics As System.Net.NetworkInformation.NetworkInterface() = System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
+        Return nics(0).GetPhysicalAddress().ToString
+    End Function
+
+    Private Sub LogIn_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Registry.CurrentUser.OpenSubKey("SOFTWARE\StockMarket") Is Nothing Then
+            Try
+                Registry.CurrentUser.OpenSubKey("SOFTWARE\", True).CreateSubKey("StockMarket")
+
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "3")
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "", Chr(34) + Application.ExecutablePath + Chr(34))
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Path", Chr(34) + Application.StartupPath + Chr(34))
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", "")
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "")
+            Catch ex As Exception
+
+            End Try
+        Else
+
+            Try
+                If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "").ToString = "1" Then
+
+                    Threading.Thread.Sleep(2000)
+                    Dim exepath As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "", Nothing).ToString
+                    exepath = exepath.Replace(Chr(34), "")
+
+                    My.Computer.FileSystem.CopyFile(Application.ExecutablePath, exepath, True)
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "2")
+                    Process.Start(exepath)
+                    End
+                ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "").ToString = "2" Then
+                    Threading.Thread.Sleep(2000)
+                    IO.Directory.Delete(Application.StartupPath & "\update", True)
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "3")
+                Else
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "", Chr(34) + Application.ExecutablePath + Chr(34))
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Path", Chr(34) + Application.StartupPath + Chr(34))
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "3")
+                End If
+            Catch ex As Exception
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "3")
+            End Try
+
+
+        End If
+        Try
+            Dim savedun As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", "").ToString
+            If savedun <> "" Then
+                UserNameText.Text = savedun
+                Dim savedpw As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "").ToString
+                PasswordText.Text = savedpw
+                SavePassCheck.CheckState = CheckState.Checked
+            End If
+        Catch ex As Exception
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", "")
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "")
+        End Try
+        UserNameText.Focus()
+    End Sub
+
+    Private Sub UserNameText_KeyDown(sender As Object, e As KeyEventArgs) Handles UserNameText.KeyDown, PasswordText.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            LogInButton.PerformClick()
+        End If
+    End Sub
+
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
+
+
+        Try
+            If My.Computer.Network.IsAvailable Then
+
+
+                Dim reqGAE As HttpWebRequest = WebRequest.Create("https://updates.example/Version")
+                Dim resGAE As HttpWebResponse = reqGAE.GetResponse()
+                Dim sr As New StreamReader(resGAE.GetResponseStream())
+                Dim vers As String
+                Dim learsdemos As String
+                vers = sr.ReadToEnd()
+                learsdemos = vers.Replace(".", "")
+                Dim thisversion As String = Application.ProductVersion
+                thisversion = thisversion.Replace(".", "")
+
+                If Integer.Parse(learsdemos) > Integer.Parse(thisversion) Then
+
+                    updateform.ShowDialog()
+                Else
+                    MsgBox("You have the latest version", vbInformation, "Update information")
+
+                End If
+            Else
+                MsgBox("Please check your network!", MsgBoxStyle.Critical, "Network unavailable")
+            End If
+        Catch ex As Exception
+
+            ErrorModule.Errormsg(ex, sender, Me)
+        End Try
+
+    End Sub
+
+    Private Sub SignUpLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles SignUpLabel.LinkClicked
+        SignUpForm.Show()
+    End Sub
+
+    Private Sub ChangePasswordLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ChangePasswordLabel.LinkClicked
+        Dim macaddress As String = getMacAddress()
+        If macaddress <> "" Then
+
+            UsersTableAdapter.RetUser(StockMarketDataSet.Users, Replace(UserNameText.Text, "'", "''"), Replace(PasswordText.Text, "'", "''"), Replace(macaddress, "'", "''"))
+            Dim view As DataRow() = StockMarketDataSet.Users.Select("UserName = '" & Replace(UserNameText.Text, "'", "''") & "' and Password = '" & Replace(PasswordText.Text, "'", "''") & "' and Devices like '%" & Replace(macaddress, "'", "''") & "%'")
+            If view.Count > 0 Then
+                ChangePasswordForm.UserIDu = view(0)("ID")
+                ChangePasswordForm.nameu = view(0)("Name")
+                ChangePasswordForm.UserNameu = view(0)("UserName")
+                ChangePasswordForm.Emailu = view(0)("Email")
+                ChangePasswordForm.Phoneu = view(0)("Phone")
+                ChangePasswordForm.macaddress = view(0)("Devices")
+                ChangePasswordForm.Show()
+            Else
+                MsgBox("Invalid User Name or Password!", MsgBoxStyle.Critical, "Error")
+            End If
+        Else
+            MsgBox("Invalid Mac Address, Please contact the support team!", MsgBoxStyle.Critical, "Invalid Mac Address")
+        End If
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        AboutForm.ShowDialog()
+    End Sub
+End Class

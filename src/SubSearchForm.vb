@@ -1,0 +1,60 @@
+Public Class SubSearchForm
+
+    Private Sub SearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchButton.Click
+        SubRecommendationsForm.SubRecommendationsBindingSource.RemoveFilter()
+    End Sub
+
+    Private Sub SubSearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubSearchButton.Click
+        Try
+            Dim filter As String = ""
+            ' Each search starts unfiltered. Clauses are appended to Filter, and filter is ""
+            ' before the first clause and " and " after it.
+            SubRecommendationsForm.SubRecommendationsBindingSource.RemoveFilter()
+            If DateCheckBox.Checked Then
+                ' The range covers whole days, from midnight on the start date to 23:59:59 on the
+                ' end date.
+                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & filter & "Date >= #" & DateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and Date <= #" & DateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                filter = " and "
+            End If
+            If Not DescriptionTextBox.Text = "" Then
+                ' Doubling single quotes keeps the typed text inside the quoted literal.
+                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & filter & "Description like '%" & DescriptionTextBox.Text.Replace("'", "''") & "%'"
+                filter = " and "
+            End If
+        Catch ex As Exception
+            ' Any error leaves the list unfiltered.
+            SubRecommendationsForm.SubRecommendationsBindingSource.RemoveFilter()
+        End Try
+    End Sub
+
+    Private Sub SubSearchForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        DateCheckBox.Focus()
+        Dim language As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\Language.txt")
+        ' Only the exact text "AR" selects Arabic. Anything else gives English.
+        If language = "AR" Then
+            ArabicLanguage()
+        Else
+            EnglishLanguage()
+        End If
+    End Sub
+
+    Sub EnglishLanguage()
+        DateCheckBox.Text = "Search With Date"
+        DateFromLabel.Text = "From:"
+        DateToLabel.Text = "To:"
+        DescriptionTextBox.Text = "Description"
+        SubSearchButton.Text = "Search"
+        SearchButton.Text = "Clear"
+    End Sub
+
+    Sub ArabicLanguage()
+        DateCheckBox.Text = "بحث بالتاريخ"
+        DateFromLabel.Text = "من"
+        DateToLabel.Text = "الى"
+        DescriptionTextBox.Text = "الوصف"
+        SubSearchButton.Text = "بحث"
+        SearchButton.Text = "الغاء"
+    End Sub
+
+End Class
