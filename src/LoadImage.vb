@@ -1,0 +1,3 @@
+Public Class LoadImage
+
+End Class

@@ -1,0 +1,55 @@
+' Test helpers: pump the message loop, answer the modal message boxes that the forms raise
+' (keeping their text for the assertions), and close what a test left open.
+Imports System.Reflection
+
+Module UI
+    ''' <summary>Every message box seen, as "caption: text".</summary>
+    Public Messages As New List(Of String)
+    ''' <summary>How the next message boxes are answered.</summary>
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents Watch As Timer
+
+    Public Sub Pump(Optional ms As Integer = 300)
+        If Watch Is Nothing Then
+            Watch = New Timer With {.Interval = 50}
+            Watch.Start()
+        End If
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(f.Text & ": " & text.GetValue(f))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The last message box's "caption: text", or "" when none came.</summary>
+    Public Function LastMessage() As String
+        Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
+    End Function
+
+    Public Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Pump(50)
+        Messages.Clear()
+        Answer = DialogResult.OK
+    End Sub
+
+    Public Sub Check(condition As Boolean, what As String)
+        If Not condition Then Throw New Exception("Check failed: " & what)
+    End Sub
+
+    Public Sub Same(expected As Object, actual As Object, what As String)
+        If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected <" & If(expected, "Nothing").ToString() & "> but was <" & If(actual, "Nothing").ToString() & ">")
+    End Sub
+End Module
