@@ -69,7 +69,7 @@ Public Class LogIn
     End Sub
     Public Function getMacAddress()
         Dim nics As System.Net.NetworkInformation.NetworkInterface() = System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
-        Return nics(0).GetPhysicalAddress().ToString
+        Return If(nics.Select(Function(n) n.GetPhysicalAddress().ToString).FirstOrDefault(Function(a) a <> ""), "")
     End Function
 
     Private Sub LogIn_Load(sender As Object, e As EventArgs) Handles MyBase.Load

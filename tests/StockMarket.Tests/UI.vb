@@ -31,6 +31,15 @@ Module UI
         Next
     End Sub
 
+    ''' <summary>Raises the control's KeyDown and, for a character, KeyPress, as typing that key does.</summary>
+    Public Function Press(control As Control, key As Keys, Optional character As Char = Nothing) As Boolean
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyEventArgs(key)})
+        If character = Nothing Then Return False
+        Dim e As New KeyPressEventArgs(character)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+        Return e.Handled
+    End Function
+
     ''' <summary>The last message box's "caption: text", or "" when none came.</summary>
     Public Function LastMessage() As String
         Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
