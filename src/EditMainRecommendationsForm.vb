@@ -1,6 +1,6 @@
 Public Class EditMainRecommendationsForm
     Public MainImageText As String
-    Private Sub PriceLimits_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles PurchasePriceTextBox.KeyPress, ChangeRatioTextBox.KeyPress, CloseChangeRatioLabel.KeyPress, CurrentPriceTextBox.KeyPress, ClosePriceTextBox.KeyPress, StopLossTextBox.KeyPress
+    Private Sub PriceLimits_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles PurchasePriceTextBox.KeyPress, ChangeRatioTextBox.KeyPress, CloseChangeRatioTextBox.KeyPress, CurrentPriceTextBox.KeyPress, ClosePriceTextBox.KeyPress, StopLossTextBox.KeyPress
         ' Only the digits 0-9 pass this check. The next line must come after it because it lets
         ' backspace (8) and the period (46) through again.
         If (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then e.Handled = True

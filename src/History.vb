@@ -75,7 +75,7 @@ Public Class History
                         ' record is deleted even when several rows are selected. An ID beyond the
                         ' Integer range fails in CInt and is reported by the Catch.
                         Dim x As Long = CLng(MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumnH.Name).Value)
-                        MainRecommendationsTableAdapter.DeleteMainRecommendations(StockMarketDataSet.MainRecommendations, CInt(x), Nothing)
+                        MainRecommendationsTableAdapter.DeleteMainRecommendations(StockMarketDataSet.MainRecommendations, CInt(x), False)
                     End If
                 Else
                     MsgBox("Please Select at least one cell or one row!", MsgBoxStyle.Critical, "Missing input")
@@ -105,18 +105,18 @@ Public Class History
                 EditMainRecommendationsForm.StateComboBox.Text = state
                 ' OpenDate fills both the date and time boxes from the same value. An empty cell
                 ' here throws, and the Catch reports it after the edit form is already open.
-                EditMainRecommendationsForm.OpenDateTextBox.Text = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value))
-                EditMainRecommendationsForm.TimeTextBox.Text = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value))
+                EditMainRecommendationsForm.OpenDateTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value))
+                EditMainRecommendationsForm.TimeTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value))
                 EditMainRecommendationsForm.PurchasePriceTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHPurchasePrice.Name).Value))
                 EditMainRecommendationsForm.ChangeRatioTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHChangeRatio.Name).Value))
                 EditMainRecommendationsForm.StopLossTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHStopLoss.Name).Value))
                 ' Hidden columns still hold their bound values, and cells are found by column
                 ' Name, so hidden fields such as CurrentPrice are still read.
                 EditMainRecommendationsForm.CurrentPriceTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCurrentPrice.Name).Value))
-                EditMainRecommendationsForm.CloseChangeRatioLabel.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseChangeRatio.Name).Value))
+                EditMainRecommendationsForm.CloseChangeRatioTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseChangeRatio.Name).Value))
                 EditMainRecommendationsForm.ClosePriceTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHClosePrice.Name).Value))
-                EditMainRecommendationsForm.CloseDateTextBox.Text = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value))
-                EditMainRecommendationsForm.CloseTimeTextBox.Text = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value))
+                EditMainRecommendationsForm.CloseDateTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value))
+                EditMainRecommendationsForm.CloseTimeTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value))
                 EditMainRecommendationsForm.MainImageText = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHImage.Name).Value)
                 EditMainRecommendationsForm.TargetTextBox.Text = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(TargetMainRecommendation.Name).Value)
                 EditMainRecommendationsForm.XAgeComboBox.Text = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(XAgeMainRecommendation.Name).Value)

@@ -1,12 +1,12 @@
 ''' <summary>
-''' Builds a filter expression for the main form's recommendations binding source from the filled
+''' Builds a filter expression for the history's recommendations binding source from the filled
 ''' fields, joined with "and".
 ''' </summary>
 Public Class HistorySearchForm
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
-        ' This clears the filter on the main list only. The search boxes keep their values for the
+        ' This clears the filter on the history list only. The search boxes keep their values for the
         ' next search.
-        MainForm.MainRecommendationsBindingSource.RemoveFilter()
+        History.MainRecommendationsBindingSource.RemoveFilter()
     End Sub
     Private Sub PriceLimits_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PPToTextBox.KeyPress, PPFromTextBox.KeyPress, CurrentPriceToTextBox.KeyPress, CurrentPriceFromTextBox.KeyPress, StopLossToTextBox.KeyPress, StopLossFromTextBox.KeyPress, ClosePriceToTextBox.KeyPress, ClosePriceFromTextBox.KeyPress, ChangeRatioToTextBox.KeyPress, ChangeRatioFromTextBox.KeyPress, CloseChangeRatioToTextBox.KeyPress, CloseChangeRatioFromTextBox.KeyPress
         ' Only digits, backspace (8) and the period (46) get through. The first test blocks
@@ -25,11 +25,11 @@ Public Class HistorySearchForm
             Dim ANDOR As String = ""
             ' Each clause below is appended to the current Filter, so clearing it first makes
             ' every search start from an empty expression instead of extending the previous one.
-            MainForm.MainRecommendationsBindingSource.RemoveFilter()
+            History.MainRecommendationsBindingSource.RemoveFilter()
             If NameTextBox.Text <> "" Then
                 ' The LIKE pattern with % on both sides matches the text anywhere in the name.
                 ' Doubling single quotes keeps a name such as O'Neil inside the string literal.
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "Name like '%" & NameTextBox.Text.Replace("'", "''") & "%'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "Name like '%" & NameTextBox.Text.Replace("'", "''") & "%'"
                 ANDOR = " and "
             End If
             If StateTextBox.Text <> "" Then
@@ -39,62 +39,62 @@ Public Class HistorySearchForm
                 If StateTextBox.Text = "Close" Then
                     x = "False"
                 End If
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "State = '" & x & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "State = '" & x & "'"
                 ANDOR = " and "
             End If
             ' A range is applied only when both ends are filled. The From boxes start at "0", so
             ' clearing the To box turns that range off.
             If PPFromTextBox.Text <> "" And PPToTextBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "PurchasePrice >= '" & PPFromTextBox.Text & "' and PurchasePrice <= '" & PPToTextBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "PurchasePrice >= '" & PPFromTextBox.Text & "' and PurchasePrice <= '" & PPToTextBox.Text & "'"
                 ANDOR = " and "
             End If
             If TargetFromTextBox.Text <> "" And TargetToTextBox.Text <> "" Then
                 ' The Target text can contain any character, so quotes are doubled before it goes
                 ' into the expression.
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "Target >= '" & TargetFromTextBox.Text.Replace("'", "''") & "' and Target <= '" & TargetToTextBox.Text.Replace("'", "''") & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "Target >= '" & TargetFromTextBox.Text.Replace("'", "''") & "' and Target <= '" & TargetToTextBox.Text.Replace("'", "''") & "'"
                 ANDOR = " and "
             End If
             If XAgeComboBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "XAge >= '" & XAgeComboBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "XAge >= '" & XAgeComboBox.Text & "'"
                 ANDOR = " and "
             End If
 
             If StopLossFromTextBox.Text <> "" And StopLossToTextBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "StopLoss >= '" & StopLossFromTextBox.Text & "' and StopLoss <= '" & StopLossToTextBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "StopLoss >= '" & StopLossFromTextBox.Text & "' and StopLoss <= '" & StopLossToTextBox.Text & "'"
                 ANDOR = " and "
             End If
 
             If CurrentPriceFromTextBox.Text <> "" And CurrentPriceToTextBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "CurrentPrice >= '" & CurrentPriceFromTextBox.Text & "' and CurrentPrice <= '" & CurrentPriceToTextBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "CurrentPrice >= '" & CurrentPriceFromTextBox.Text & "' and CurrentPrice <= '" & CurrentPriceToTextBox.Text & "'"
                 ANDOR = " and "
             End If
             If ClosePriceFromTextBox.Text <> "" And ClosePriceToTextBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "ClosePrice >= '" & ClosePriceFromTextBox.Text & "' and ClosePrice <= '" & ClosePriceToTextBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "ClosePrice >= '" & ClosePriceFromTextBox.Text & "' and ClosePrice <= '" & ClosePriceToTextBox.Text & "'"
                 ANDOR = " and "
             End If
             If ChangeRatioFromTextBox.Text <> "" And ChangeRatioToTextBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "ChangeRatio >= '" & ChangeRatioFromTextBox.Text & "' and ChangeRatio <= '" & ChangeRatioToTextBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "ChangeRatio >= '" & ChangeRatioFromTextBox.Text & "' and ChangeRatio <= '" & ChangeRatioToTextBox.Text & "'"
                 ANDOR = " and "
             End If
             If CloseChangeRatioFromTextBox.Text <> "" And CloseChangeRatioToTextBox.Text <> "" Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "CloseChangeRatio >= '" & CloseChangeRatioFromTextBox.Text & "' and CloseChangeRatio <= '" & CloseChangeRatioToTextBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "CloseChangeRatio >= '" & CloseChangeRatioFromTextBox.Text & "' and CloseChangeRatio <= '" & CloseChangeRatioToTextBox.Text & "'"
                 ANDOR = " and "
             End If
 
             If OpenDateCheckBox.Checked = True Then
                 ' Dates go in #...# literals. Pairing 00:00:00 with 23:59:59 makes both picked
                 ' days fully inclusive, whatever time the pickers hold.
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "OpenDate >= #" & OpenDateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and OpenDate <= #" & OpenDateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "OpenDate >= #" & OpenDateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and OpenDate <= #" & OpenDateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
                 ANDOR = " and "
             End If
             If CloseDateCheckBox.Checked = True Then
-                MainForm.MainRecommendationsBindingSource.Filter = MainForm.MainRecommendationsBindingSource.Filter & ANDOR & "CloseDate >= #" & CloseDateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and CloseDate <= #" & CloseDateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "CloseDate >= #" & CloseDateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and CloseDate <= #" & CloseDateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
                 ANDOR = " and "
             End If
         Catch ex As Exception
             ' Filter is assigned clause by clause, so a failure part-way could leave a partial
             ' filter. Removing it shows all rows instead.
-            MainForm.MainRecommendationsBindingSource.RemoveFilter()
+            History.MainRecommendationsBindingSource.RemoveFilter()
         End Try
     End Sub
 

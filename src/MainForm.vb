@@ -125,8 +125,8 @@ Public Class MainForm
                 EditMainRecommendationsForm.StateComboBox.Text = State
                 ' Both the date box and the time box receive the full parsed date-time of the same
                 ' cell.
-                EditMainRecommendationsForm.OpenDateTextBox.Text = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsOpenDate.Name).Value)
-                EditMainRecommendationsForm.TimeTextBox.Text = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsOpenDate.Name).Value)
+                EditMainRecommendationsForm.OpenDateTextBox.Value = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsOpenDate.Name).Value)
+                EditMainRecommendationsForm.TimeTextBox.Value = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsOpenDate.Name).Value)
                 ' Rounds to 2 places using Decimal.Round's default to-even rule, e.g. 12.3456
                 ' gives 12.35 and 2.125 gives 2.12. A cell that cannot be parsed throws, the catch
                 ' reports it, and the fields after it keep their old text.
@@ -136,8 +136,8 @@ Public Class MainForm
                 EditMainRecommendationsForm.CurrentPriceTextBox.Text = Decimal.Round(Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsCurrentPrice.Name).Value), 2)
                 EditMainRecommendationsForm.ClosePriceTextBox.Text = Decimal.Round(Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsClosePrice.Name).Value), 2)
                 EditMainRecommendationsForm.CloseChangeRatioTextBox.Text = Decimal.Round(Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsCloseChangeRatio.Name).Value), 2)
-                EditMainRecommendationsForm.CloseDateTextBox.Text = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsCloseDate.Name).Value)
-                EditMainRecommendationsForm.CloseTimeTextBox.Text = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsCloseDate.Name).Value)
+                EditMainRecommendationsForm.CloseDateTextBox.Value = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsCloseDate.Name).Value)
+                EditMainRecommendationsForm.CloseTimeTextBox.Value = DateTime.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsCloseDate.Name).Value)
                 EditMainRecommendationsForm.TargetTextBox.Text = MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsTarget.Name).Value
                 EditMainRecommendationsForm.XAgeComboBox.Text = MainRecommendationsDataGridView.CurrentRow.Cells(MainXAge.Name).Value
             Else

@@ -77,8 +77,8 @@ Public Class SubRecommendationsForm
                 EditSubRecommendationForm.Show()
                 EditSubRecommendationForm.DescriptionTextBox.Text = SubRecommendationsDataGridView.CurrentRow.Cells(SubDescription.Name).Value
                 ' Both boxes get the same full date and time.
-                EditSubRecommendationForm.DateTextBox.Text = DateTime.Parse(SubRecommendationsDataGridView.CurrentRow.Cells(SubDate.Name).Value)
-                EditSubRecommendationForm.TimeTextBox.Text = DateTime.Parse(SubRecommendationsDataGridView.CurrentRow.Cells(SubDate.Name).Value)
+                EditSubRecommendationForm.DateTextBox.Value = DateTime.Parse(SubRecommendationsDataGridView.CurrentRow.Cells(SubDate.Name).Value)
+                EditSubRecommendationForm.TimeTextBox.Value = DateTime.Parse(SubRecommendationsDataGridView.CurrentRow.Cells(SubDate.Name).Value)
             Else
                 MsgBox("Please Select at least one cell or one row!", MsgBoxStyle.Critical, "Missing input")
             End If

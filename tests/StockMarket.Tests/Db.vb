@@ -24,9 +24,19 @@ Module Db
         Return users.Rows(0)("ID")
     End Function
 
-    Public Function NewMain(name As String, open As Boolean, Optional buy As Decimal = 10D, Optional closeRatio As Decimal? = Nothing) As Long
+    ''' <summary>A recommendation stored as the add form stores one (closed ones as the edit form closes them).</summary>
+    Public Function NewMain(name As String, open As Boolean, Optional buy As Decimal = 10D, Optional current As Decimal = 11D, Optional stopLoss As Decimal = 9D,
+                            Optional target As Decimal = 15D, Optional xAge As String = "Short-Age ", Optional opened As Date = #3/1/2026 10:30:00 AM#, Optional closeRatio As Decimal = 0D) As Long
         Dim table As New StockMarket.StockMarketDataSet.MainRecommendationsDataTable()
-        Call New MainRecommendationsTableAdapter().InsertMainRecommendations(table, name, open, New Date(2026, 3, 1, 10, 30, 0), If(open, Nothing, New Date?(New Date(2026, 4, 1, 11, 0, 0))), buy, 12D, 9D, 11D, 10D, If(open, Nothing, New Decimal?(11D)), closeRatio, Nothing, open, 15D, "3")
+        Call New MainRecommendationsTableAdapter().InsertMainRecommendations(table, name, open, opened, #4/1/2026 11:00:00 AM#, buy, 0D, stopLoss, current,
+                                                                            Decimal.Round((current - buy) / buy * 100, 2), If(open, 0D, buy * (1 + closeRatio / 100)), closeRatio, "", open, target, xAge)
         Return table.Select("Name = '" & name & "'")(0)("ID")
+    End Function
+
+    ''' <summary>The stored recommendations that are open (or closed), as the adapter returns them.</summary>
+    Public Function Stored(open As Boolean) As DataRow()
+        Dim table As New StockMarket.StockMarketDataSet.MainRecommendationsDataTable()
+        Call New MainRecommendationsTableAdapter().RetreiveDataMainRecommendations(table, open)
+        Return table.Select()
     End Function
 End Module
