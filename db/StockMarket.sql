@@ -86,7 +86,8 @@ BEGIN
     CALL sp_ret_MainRecommendations(p_StateD);
 END //
 
--- Sub-recommendations (follow-up notes); p_StateD is taken as the callers pass it and changes nothing
+-- Sub-recommendations (follow-up notes); p_StateD is taken as the callers pass it and changes nothing.
+-- A note added without an image gets an empty image name, as a main recommendation does.
 
 CREATE OR REPLACE PROCEDURE sp_ret_SubRecommendations(p_MainID BIGINT)
 BEGIN
@@ -95,7 +96,7 @@ END //
 
 CREATE OR REPLACE PROCEDURE sp_Insert_SubRecommendationsTable(p_MainID BIGINT, p_Image TEXT, p_Description TEXT, p_Date DATETIME, p_UserID BIGINT)
 BEGIN
-    INSERT INTO SubRecommendations (MainID, Image, Description, Date, UserID) VALUES (p_MainID, p_Image, p_Description, p_Date, p_UserID);
+    INSERT INTO SubRecommendations (MainID, Image, Description, Date, UserID) VALUES (p_MainID, COALESCE(p_Image, ''), p_Description, p_Date, p_UserID);
     CALL sp_ret_SubRecommendations(p_MainID);
 END //
 

@@ -87,10 +87,10 @@ Partial Class SubRecommendationsForm
         '
         'SubRecommendationsBindingNavigator
         '
-        Me.SubRecommendationsBindingNavigator.AddNewItem = Me.SubAddButton
+        Me.SubRecommendationsBindingNavigator.AddNewItem = Nothing
         Me.SubRecommendationsBindingNavigator.BindingSource = Me.SubRecommendationsBindingSource
         Me.SubRecommendationsBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.SubRecommendationsBindingNavigator.DeleteItem = Me.SubDeleteButton
+        Me.SubRecommendationsBindingNavigator.DeleteItem = Nothing
         Me.SubRecommendationsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.SubAddButton, Me.SubDeleteButton, Me.SubEditButton, Me.SubSearchButton, Me.ChangeSubImage})
         Me.SubRecommendationsBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.SubRecommendationsBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

@@ -43,7 +43,7 @@ Public Class SubSearchForm
         DateCheckBox.Text = "Search With Date"
         DateFromLabel.Text = "From:"
         DateToLabel.Text = "To:"
-        DescriptionTextBox.Text = "Description"
+        DecriptionLabel.Text = "Description:"
         SubSearchButton.Text = "Search"
         SearchButton.Text = "Clear"
     End Sub
@@ -52,7 +52,7 @@ Public Class SubSearchForm
         DateCheckBox.Text = "بحث بالتاريخ"
         DateFromLabel.Text = "من"
         DateToLabel.Text = "الى"
-        DescriptionTextBox.Text = "الوصف"
+        DecriptionLabel.Text = "الوصف"
         SubSearchButton.Text = "بحث"
         SearchButton.Text = "الغاء"
     End Sub
