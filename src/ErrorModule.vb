@@ -21,7 +21,9 @@ Module ErrorModule
                 Directory.CreateDirectory(Application.StartupPath & "\Errors\")
             End If
             ' Semicolons replace colons, which Windows file names cannot contain.
-            bm.Save(Application.StartupPath & "\Errors\" & DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            Using shot As FileStream = File.Create(Application.StartupPath & "\Errors\" & DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg")
+                bm.Save(shot, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\Errors.txt", DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & " : " & ex.Message & vbNewLine)
         End Try

@@ -197,4 +197,23 @@ Public Class LogIn
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         AboutForm.ShowDialog()
     End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        End
+    End Sub
+
+    ''' <summary>
+    ''' Saves the language in Language.txt, which every form reads when it opens.
+    ''' </summary>
+    Private Sub ARToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ARToolStripMenuItem.Click
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\Language.txt", "AR", False)
+        ARToolStripMenuItem.Checked = True
+        ENToolStripMenuItem.Checked = False
+    End Sub
+
+    Private Sub ENToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ENToolStripMenuItem.Click
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\Language.txt", "EN", False)
+        ENToolStripMenuItem.Checked = True
+        ARToolStripMenuItem.Checked = False
+    End Sub
 End Class

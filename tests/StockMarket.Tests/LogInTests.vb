@@ -82,10 +82,13 @@ Public Class LogInTests
 
     Public Sub DatabaseFailureReachesTheErrorReport()
         Dim errors As String = IO.Path.Combine(Application.StartupPath, "Errors.txt")
+        Dim shots As String = IO.Path.Combine(Application.StartupPath, "Errors")
         If IO.File.Exists(errors) Then IO.File.Delete(errors)
+        If IO.Directory.Exists(shots) Then IO.Directory.Delete(shots, True)
         App.Forms.LogIn.UsersTableAdapter.Connection = New Data.SqlClient.SqlConnection("Data Source=localhost,1;Initial Catalog=StockMarket;User ID=stockmarket;Password=x;Connect Timeout=2")
         LogInAs("anyone", "Secret#2026a")
         Check(LastMessage().Contains("There was an error occured" & vbNewLine & "LogInButton"), LastMessage())
         Check(IO.File.ReadAllText(errors).Contains("LogInButton --"), "Errors.txt line")
+        Same(1, IO.Directory.GetFiles(shots, "*.jpeg").Length, "screenshot of the form")
     End Sub
 End Class
