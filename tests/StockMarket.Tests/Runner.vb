@@ -1,6 +1,6 @@
 ' Runs every public Sub of the classes whose names end in "Tests", one at a time on this one
 ' (UI) thread, and prints "N passed, N failed". Arguments, if any, keep only the tests whose
-' "Class.Method" name contains one of them; "--child Name" runs one of AccountsTests' scenarios.
+' "Class.Method" name contains one of them; "--child Name" runs the scenario of that name (a Friend Shared Sub).
 Imports System.Reflection
 
 Module Runner
@@ -9,7 +9,7 @@ Module Runner
         If args.Length = 2 AndAlso args(0) = "--child" Then
             ' A scenario that should end the program: reaching the line after it means it did not.
             Pump(0)
-            GetType(AccountsTests).GetMethod(args(1), BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
+            GetType(Runner).Assembly.GetTypes().Select(Function(t) t.GetMethod(args(1), BindingFlags.NonPublic Or BindingFlags.Static)).First(Function(m) m IsNot Nothing).Invoke(Nothing, Nothing)
             Console.WriteLine("still running")
             Return 3
         End If

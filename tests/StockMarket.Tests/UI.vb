@@ -7,6 +7,8 @@ Module UI
     Public Messages As New List(Of String)
     ''' <summary>How the next message boxes are answered.</summary>
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>The file that the next file dialogs choose, typed into their file name box; Nothing cancels them.</summary>
+    Public FileChoice As String
     Private WithEvents Watch As Timer
 
     Public Sub Pump(Optional ms As Integer = 300)
@@ -27,6 +29,9 @@ Module UI
                 Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(f.Text & ": " & text.GetValue(f))
                 f.DialogResult = Answer
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                If FileChoice IsNot Nothing Then f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = FileChoice
+                f.Controls.OfType(Of Button)().First(Function(b) b.Text = If(FileChoice Is Nothing, "Cancel", "Open")).PerformClick()
             End If
         Next
     End Sub
@@ -52,6 +57,7 @@ Module UI
         Pump(50)
         Messages.Clear()
         Answer = DialogResult.OK
+        FileChoice = Nothing
     End Sub
 
     Public Sub Check(condition As Boolean, what As String)
