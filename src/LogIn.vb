@@ -96,6 +96,7 @@ Public Class LogIn
 
                     My.Computer.FileSystem.CopyFile(Application.ExecutablePath, exepath, True)
                     My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "2")
+                    Registry.CurrentUser.OpenSubKey("SOFTWARE\StockMarket").Flush()
                     Process.Start(exepath)
                     End
                 ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "").ToString = "2" Then

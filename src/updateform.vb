@@ -11,6 +11,8 @@ Public Class updateform
             Dim wc As New Net.WebClient
             wc.DownloadFile("https://updates.example/stockapp/StockMarket.exe", folder & "\StockMarket.exe")
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "ulevel", "1")
+            ' Written now, before the copy starts and reads it (Mono keeps registry writes back for a while).
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\StockMarket").Flush()
             Process.Start(folder & "\StockMarket.exe")
             End
         Catch ex As Exception

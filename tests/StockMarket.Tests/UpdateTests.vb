@@ -36,6 +36,9 @@ Public Class UpdateTests
         For Each file As String In IO.Directory.GetFiles(Application.StartupPath)
             IO.File.Copy(file, IO.Path.Combine(folder, IO.Path.GetFileName(file)))
         Next
+        ' Mono writes registry changes back a few seconds later: let this process's pending writes land
+        ' first, so that they cannot overwrite the update's own.
+        Threading.Thread.Sleep(3500)
         Dim program As String = IO.Path.Combine(folder, "StockMarket.Tests.exe")
         Dim download As String = IO.Path.Combine(Site, "StockMarket.exe")
         IO.File.Copy(IO.Path.Combine(Application.StartupPath, "StockMarket.exe"), download, True)
