@@ -4,8 +4,4 @@ Public Class AboutForm
         VersionLabel.Text = "Version " & My.Application.Info.Version.ToString
         DescriptionLabel.Text = My.Application.Info.Description
     End Sub
-
-    Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
-        Me.Close()
-    End Sub
 End Class

@@ -21,7 +21,7 @@ Public Class NotesTests
     End Sub
 
     ''' <summary>Double-clicks the main list's row of that recommendation, as the user opens its notes.</summary>
-    Private Shared Function OpenNotes(name As String) As StockMarket.SubRecommendationsForm
+    Public Shared Function OpenNotes(name As String) As StockMarket.SubRecommendationsForm
         Dim grid As DataGridView = App.Forms.MainForm.MainRecommendationsDataGridView
         RecommendationsTests.SelectRow(grid, App.Forms.MainForm.MainRecommendationsName.Name, name)
         Dim click As New DataGridViewCellMouseEventArgs(grid.CurrentCell.ColumnIndex, grid.CurrentCell.RowIndex, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))

@@ -100,11 +100,7 @@ Public Class UpdateTests
         main.ChangeMainImage.PerformClick()
         Pump()
         Same("logo.png", Stored(True).Single()("Image"), "main image name")
-        main.MainRecommendationsDataGridView.CurrentCell = main.MainRecommendationsDataGridView.Rows(0).Cells(main.MainRecommendationsName.Name)
-        Dim click As New DataGridViewCellMouseEventArgs(1, 0, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.MainRecommendationsDataGridView, {click})
-        Pump()
-        App.Forms.SubRecommendationsForm.ChangeSubImage.PerformClick()
+        NotesTests.OpenNotes("Pictured").ChangeSubImage.PerformClick()
         Pump()
         Same("logo.png", App.Forms.SubRecommendationsForm.StockMarketDataSet.SubRecommendations.Rows(0)("Image"), "note image name")
     End Sub
@@ -136,8 +132,7 @@ Public Class UpdateTests
         GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.PictureBox1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
         Pump()
         Check(App.Forms.LoadImage.Visible AndAlso App.Forms.LoadImage.PictureBox1.Image Is main.PictureBox1.Image, "LoadImage shows the same picture")
-        Dim click As New DataGridViewCellMouseEventArgs(1, main.MainRecommendationsDataGridView.CurrentCell.RowIndex, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.MainRecommendationsDataGridView, {click})
+        NotesTests.OpenNotes("Pictured")
         WaitForPicture(App.Forms.SubRecommendationsForm.PictureBox1, App.Forms.SubRecommendationsForm.BackgroundLoadImages)
         Same(New Drawing.Size(5, 4), App.Forms.SubRecommendationsForm.PictureBox1.Image.Size, "note picture")
     End Sub
