@@ -12,7 +12,7 @@ Public Class HistoryTests
         Pump()
     End Sub
 
-    Private Shared Function Listed() As String
+    Friend Shared Function Listed() As String
         Return String.Join(",", MainListTests.Names(App.Forms.History.MainRecommendationsDataGridView, App.Forms.History.MainRecommendationsHName.Name))
     End Function
 
@@ -66,7 +66,7 @@ Public Class HistoryTests
         expect("Closed Beta")
         search.ClosePriceToTextBox.Text = "20"
         expect("")
-        Same("Still Open", String.Join(",", MainListTests.Names(App.Forms.MainForm.MainRecommendationsDataGridView, App.Forms.MainForm.MainRecommendationsName.Name)), "main list untouched")
+        Same("Still Open", RecommendationsTests.Listed(App.Forms.MainForm), "main list untouched")
         search.ClearButton.PerformClick()
         Same("Closed Alpha,Closed Beta", Listed(), "after Clear")
     End Sub

@@ -11,7 +11,7 @@ Public Class RecommendationsTests
         Return App.Forms.MainForm
     End Function
 
-    Private Shared Function Listed(main As StockMarket.MainForm) As String
+    Friend Shared Function Listed(main As StockMarket.MainForm) As String
         Return String.Join(",", MainListTests.Names(main.MainRecommendationsDataGridView, main.MainRecommendationsName.Name))
     End Function
 
@@ -111,7 +111,7 @@ Public Class RecommendationsTests
         Same(15D, closed("CloseChangeRatio"), "close change ratio")
         main.MainFormHistoryForm.PerformClick()
         Pump()
-        Same("Maaden", String.Join(",", MainListTests.Names(App.Forms.History.MainRecommendationsDataGridView, App.Forms.History.MainRecommendationsHName.Name)), "history")
+        Same("Maaden", HistoryTests.Listed(), "history")
     End Sub
 
     Public Sub EditOrDeleteWithNoRowSelectedAsksForOne()
