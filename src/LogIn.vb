@@ -148,6 +148,7 @@ Public Class LogIn
                 Dim vers As String
                 Dim learsdemos As String
                 vers = sr.ReadToEnd()
+                sr.Close()
                 learsdemos = vers.Replace(".", "")
                 Dim thisversion As String = Application.ProductVersion
                 thisversion = thisversion.Replace(".", "")

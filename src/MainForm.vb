@@ -208,6 +208,7 @@ Public Class MainForm
                 Dim webresponse As System.Net.HttpWebResponse = webrequest.GetResponse
                 Dim strmreader As New IO.StreamReader(webresponse.GetResponseStream)
                 Dim mytextbox As String = strmreader.ReadToEnd
+                strmreader.Close()
                 Dim rtext As String = mytextbox.Replace(".", "")
                 Dim ctext As String = Application.ProductVersion
                 ctext = ctext.Replace(".", "")

@@ -42,10 +42,10 @@ Public Class UpdateTests
         Dim program As String = IO.Path.Combine(folder, "StockMarket.Tests.exe")
         Dim download As String = IO.Path.Combine(Site, "StockMarket.exe")
         IO.File.Copy(IO.Path.Combine(Application.StartupPath, "StockMarket.exe"), download, True)
-        IO.File.WriteAllText(IO.Path.Combine(Site, "Version"), "1.0.0.1")
         Try
             ' The log-in window's Check for Updates runs in a program copied to its own folder, which
-            ' the update then replaces with the downloaded StockMarket.exe and starts again.
+            ' the update then replaces with the downloaded StockMarket.exe and starts again. Two checks
+            ' before the newer version must leave the server's connections free for the download.
             Dim start As New ProcessStartInfo("mono", """" & program & """ --child LogInUpdate") With {.UseShellExecute = False, .WorkingDirectory = folder}
             start.EnvironmentVariables("MONO_PATH") = folder
             Process.Start(start).WaitForExit(60000)
@@ -80,6 +80,9 @@ Public Class UpdateTests
     Friend Shared Sub LogInUpdate()
         App.Forms.LogIn.Show()
         Pump()
+        App.Forms.LogIn.CheckForUpdatesToolStripMenuItem.PerformClick()
+        App.Forms.LogIn.CheckForUpdatesToolStripMenuItem.PerformClick()
+        IO.File.WriteAllText(IO.Path.Combine(Site, "Version"), "1.0.0.1")
         App.Forms.LogIn.CheckForUpdatesToolStripMenuItem.PerformClick()
         Pump(3000)
     End Sub
