@@ -98,9 +98,9 @@ Public Class History
                 EditMainRecommendationsForm.Tag = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumnH.Name).Value
                 EditMainRecommendationsForm.NameTextBox.Text = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHName.Name).Value)
                 Dim state As String = "Open"
-                ' Any State value other than False leaves the combo showing "Open".
+                ' A closed row (State False) shows "Close"; any other value leaves "Open".
                 If MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHState.Name).Value = False Then
-                    state = "False"
+                    state = "Close"
                 End If
                 EditMainRecommendationsForm.StateComboBox.Text = state
                 ' OpenDate fills both the date and time boxes from the same value. An empty cell

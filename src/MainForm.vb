@@ -120,8 +120,8 @@ Public Class MainForm
                 EditMainRecommendationsForm.Tag = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumn.Name).Value
                 EditMainRecommendationsForm.NameTextBox.Text = MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsName.Name).Value
                 Dim State As String = "Open"
-                ' A cleared State cell gives the text "False"; any other value gives "Open".
-                If MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsState.Name).Value = False Then State = "False"
+                ' A cleared State cell gives the text "Close"; any other value gives "Open".
+                If MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsState.Name).Value = False Then State = "Close"
                 EditMainRecommendationsForm.StateComboBox.Text = State
                 ' Both the date box and the time box receive the full parsed date-time of the same
                 ' cell.

@@ -30,6 +30,13 @@ Public Class HistoryTests
         Same("Close Change Ratio:", edit.CloseChangeRatioLabel.Text, "the caption stays")
         Same(#4/1/2026 11:00:00 AM#, edit.CloseDateTextBox.Value, "close date")
         Same(#1/5/2026 9:00:00 AM#, edit.OpenDateTextBox.Value, "open date")
+        Same("Close", edit.StateComboBox.Text, "state of a closed row")
+        edit.AddButton.PerformClick()
+        Pump()
+        Same(0, Messages.Count, "saved unchanged")
+        Dim saved As DataRow = Stored(False).Single(Function(r) r("Name") = "Closed Alpha")
+        Same(11.25D, saved("ClosePrice"), "still closed with its close price")
+        Same(12.5D, saved("CloseChangeRatio"), "still closed with its close change ratio")
     End Sub
 
     Public Sub DeleteKeepsShowingTheOtherClosedOnes()
