@@ -48,13 +48,13 @@ Partial Class AboutForm
         '
         'DescriptionLabel
         '
-        Me.DescriptionLabel.AutoSize = True
+        Me.DescriptionLabel.AutoSize = False
         Me.DescriptionLabel.Font = New System.Drawing.Font("Sitka Text", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DescriptionLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(151, Byte), Integer))
         Me.DescriptionLabel.Location = New System.Drawing.Point(12, 90)
         Me.DescriptionLabel.Name = "DescriptionLabel"
         Me.DescriptionLabel.TabIndex = 2
-        Me.DescriptionLabel.MaximumSize = New System.Drawing.Size(469, 0)
+        Me.DescriptionLabel.Size = New System.Drawing.Size(469, 60)
         '
         'OKButton
         '
