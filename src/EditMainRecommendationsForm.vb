@@ -39,7 +39,7 @@ Public Class EditMainRecommendationsForm
                                                CloseDateTextBox.Value.ToString("yyyy/MM/dd") + " " + CloseTimeTextBox.Value.ToString("HH:mm:ss"),
                                               Decimal.Parse(PurchasePriceTextBox.Text), 0, Decimal.Parse(StopLossTextBox.Text),
                                               Decimal.Parse(CurrentPriceTextBox.Text), Decimal.Parse(ChangeRatioTextBox.Text),
-                                              Decimal.Parse(ClosePriceTextBox.Text), Decimal.Parse(CloseChangeRatioTextBox.Text), MainImageText, True,
+                                              If(ClosePriceTextBox.Text = "", 0, Decimal.Parse(ClosePriceTextBox.Text)), If(CloseChangeRatioTextBox.Text = "", 0, Decimal.Parse(CloseChangeRatioTextBox.Text)), MainImageText, True,
                                               Decimal.Parse(TargetTextBox.Text), Replace(XAgeComboBox.Text, "'", "''"))
                 ' The form is disposed only after the update returns. On an exception it stays
                 ' open.

@@ -17,6 +17,7 @@ Module ErrorModule
             Dim g As Graphics = Graphics.FromImage(bm)
             ' Copies the screen area under the form, so anything overlapping it is captured too.
             g.CopyFromScreen(frm.Bounds.X, frm.Bounds.Y, 0, 0, frm.Bounds.Size, CopyPixelOperation.SourceCopy)
+            g.Dispose()
             If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Errors\") = False Then
                 Directory.CreateDirectory(Application.StartupPath & "\Errors\")
             End If
@@ -24,6 +25,7 @@ Module ErrorModule
             Using shot As FileStream = File.Create(Application.StartupPath & "\Errors\" & DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg")
                 bm.Save(shot, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using
+            bm.Dispose()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\Errors.txt", DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & " : " & ex.Message & vbNewLine)
         End Try

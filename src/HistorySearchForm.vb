@@ -55,7 +55,7 @@ Public Class HistorySearchForm
                 ANDOR = " and "
             End If
             If XAgeComboBox.Text <> "" Then
-                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "XAge >= '" & XAgeComboBox.Text & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "XAge = '" & XAgeComboBox.Text & "'"
                 ANDOR = " and "
             End If
 
@@ -84,17 +84,18 @@ Public Class HistorySearchForm
             If OpenDateCheckBox.Checked = True Then
                 ' Dates go in #...# literals. Pairing 00:00:00 with 23:59:59 makes both picked
                 ' days fully inclusive, whatever time the pickers hold.
-                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "OpenDate >= #" & OpenDateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and OpenDate <= #" & OpenDateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "OpenDate >= #" & OpenDateFromTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 00:00:00# and OpenDate <= #" & OpenDateToTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 23:59:59#"
                 ANDOR = " and "
             End If
             If CloseDateCheckBox.Checked = True Then
-                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "CloseDate >= #" & CloseDateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and CloseDate <= #" & CloseDateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "CloseDate >= #" & CloseDateFromTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 00:00:00# and CloseDate <= #" & CloseDateToTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 23:59:59#"
                 ANDOR = " and "
             End If
         Catch ex As Exception
             ' Filter is assigned clause by clause, so a failure part-way could leave a partial
-            ' filter. Removing it shows all rows instead.
+            ' filter. Removing it shows all rows instead, and the error is reported.
             History.MainRecommendationsBindingSource.RemoveFilter()
+            Errormsg(ex, sender, Me)
         End Try
     End Sub
 

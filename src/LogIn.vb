@@ -37,7 +37,7 @@ Public Class LogIn
                             MainForm.userrole = view(0)("IsAdmin")
                             If SavePassCheck.Checked Then
                                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", UserNameText.Text)
-                                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", PasswordText.Text)
+                                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(PasswordText.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)))
                             Else
                                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "UserName", "")
                                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "")
@@ -119,7 +119,7 @@ Public Class LogIn
             If savedun <> "" Then
                 UserNameText.Text = savedun
                 Dim savedpw As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "").ToString
-                PasswordText.Text = savedpw
+                PasswordText.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(savedpw), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
                 SavePassCheck.CheckState = CheckState.Checked
             End If
         Catch ex As Exception
@@ -146,14 +146,13 @@ Public Class LogIn
                 Dim resGAE As HttpWebResponse = reqGAE.GetResponse()
                 Dim sr As New StreamReader(resGAE.GetResponseStream())
                 Dim vers As String
-                Dim learsdemos As String
+                Dim learsdemos As Version
                 vers = sr.ReadToEnd()
                 sr.Close()
-                learsdemos = vers.Replace(".", "")
-                Dim thisversion As String = Application.ProductVersion
-                thisversion = thisversion.Replace(".", "")
+                learsdemos = New Version(vers)
+                Dim thisversion As New Version(Application.ProductVersion)
 
-                If Integer.Parse(learsdemos) > Integer.Parse(thisversion) Then
+                If learsdemos > thisversion Then
 
                     updateform.ShowDialog()
                 Else

@@ -209,10 +209,9 @@ Public Class MainForm
                 Dim strmreader As New IO.StreamReader(webresponse.GetResponseStream)
                 Dim mytextbox As String = strmreader.ReadToEnd
                 strmreader.Close()
-                Dim rtext As String = mytextbox.Replace(".", "")
-                Dim ctext As String = Application.ProductVersion
-                ctext = ctext.Replace(".", "")
-                If Integer.Parse(rtext) > Integer.Parse(ctext) Then
+                Dim rtext As New Version(mytextbox)
+                Dim ctext As New Version(Application.ProductVersion)
+                If rtext > ctext Then
                     updateform.ShowDialog()
                 Else
                     MsgBox("You have the latest version", MsgBoxStyle.Information, "Update information")
@@ -270,7 +269,8 @@ Public Class MainForm
             End While
             ' This placeholder stays until RunWorkerCompleted puts tImage in its place.
             PictureBox1.Image = My.Resources.Loading
-            BackgroundLoadImages.RunWorkerAsync()
+            ' The grid is read here, on the UI thread: the worker gets the image name, or Nothing with no selection.
+            BackgroundLoadImages.RunWorkerAsync(If(MainRecommendationsDataGridView.SelectedRows.Count > 0 Or MainRecommendationsDataGridView.SelectedCells.Count > 0, MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsImage.Name).Value, Nothing))
         Catch ex As Exception
             ' Falls back to the empty-stock image so the loading placeholder does not stay on
             ' screen after a failure.
@@ -336,17 +336,18 @@ Public Class MainForm
     Private Sub BackgroundLoadImages_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundLoadImages.DoWork
         Try
             If My.Computer.Network.IsAvailable = True Then
-                If MainRecommendationsDataGridView.SelectedRows.Count > 0 Or MainRecommendationsDataGridView.SelectedCells.Count > 0 Then
-                    Dim img As Object = MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsImage.Name).Value
+                If e.Argument IsNot Nothing Then
+                    Dim img As Object = e.Argument
                     ' The DBNull test must come before the comparison with "", because DBNull
                     ' cannot be compared as a string. A null or empty name shows the empty-stock
                     ' image without any download.
                     If IsDBNull(img) = False Then
                         If img <> "" Then
-                            Dim wc As New Net.WebClient
-                            ' The image is fetched by the file name stored in the Image column,
-                            ' the same bare name that ChangeMainImage saves.
-                            tImage = Image.FromStream(New IO.MemoryStream(wc.DownloadData("https://updates.example/stockapp/Images/" & img.ToString)))
+                            Using wc As New Net.WebClient
+                                ' The image is fetched by the file name stored in the Image column,
+                                ' the same bare name that ChangeMainImage saves.
+                                tImage = Image.FromStream(New IO.MemoryStream(wc.DownloadData("https://updates.example/stockapp/Images/" & img.ToString)))
+                            End Using
                         Else
                             tImage = My.Resources.StockEmpty
                         End If

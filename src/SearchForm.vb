@@ -46,7 +46,7 @@ Public Class SearchForm
             If XAgeComboBox.Text <> "" Then
                 ' The selected item text is used as-is, including the trailing space in "Short-Age
                 ' ".
-                MainForm.MainRecommendationsBindingSource.Filter &= CombinedAndCommand & "XAge >= '" & XAgeComboBox.Text.Replace("'", "''") & "'"
+                MainForm.MainRecommendationsBindingSource.Filter &= CombinedAndCommand & "XAge = '" & XAgeComboBox.Text.Replace("'", "''") & "'"
                 CombinedAndCommand = " and "
             End If
 
@@ -71,15 +71,16 @@ Public Class SearchForm
             If OpenDateCheckBox.Checked Then
                 ' The range covers whole days, from 00:00:00 on the From date to 23:59:59 on the
                 ' To date. The # marks delimit date literals in the filter expression.
-                MainForm.MainRecommendationsBindingSource.Filter &= CombinedAndCommand & "OpenDate >= #" & FromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and OpenDate <= #" & ToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                MainForm.MainRecommendationsBindingSource.Filter &= CombinedAndCommand & "OpenDate >= #" & FromTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 00:00:00# and OpenDate <= #" & ToTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 23:59:59#"
                 CombinedAndCommand = " and "
             End If
 
 
         Catch ex As Exception
             ' If any clause makes the filter expression fail, the list is left unfiltered rather
-            ' than half-filtered.
+            ' than half-filtered, and the error is reported.
             MainForm.MainRecommendationsBindingSource.RemoveFilter()
+            Errormsg(ex, sender, Me)
         End Try
 
     End Sub

@@ -125,7 +125,8 @@ Public Class SubRecommendationsForm
             End While
             ' Loading stays visible until RunWorkerCompleted replaces it.
             PictureBox1.Image = My.Resources.Loading
-            BackgroundLoadImages.RunWorkerAsync()
+            ' The grid is read here, on the UI thread: the worker gets the image name, or Nothing with no selection.
+            BackgroundLoadImages.RunWorkerAsync(If(SubRecommendationsDataGridView.SelectedRows.Count > 0 Or SubRecommendationsDataGridView.SelectedCells.Count > 0, SubRecommendationsDataGridView.CurrentRow.Cells(SubImage.Name).Value, Nothing))
         Catch ex As Exception
             PictureBox1.Image = My.Resources.StockEmpty
             Errormsg(ex, sender, Me)
@@ -139,16 +140,17 @@ Public Class SubRecommendationsForm
     Private Sub BackgroundLoadImages_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundLoadImages.DoWork
         Try
             If My.Computer.Network.IsAvailable Then
-                If SubRecommendationsDataGridView.SelectedRows.Count > 0 Or SubRecommendationsDataGridView.SelectedCells.Count > 0 Then
+                If e.Argument IsNot Nothing Then
                     Dim title As Object
-                    title = SubRecommendationsDataGridView.CurrentRow.Cells(SubImage.Name).Value
+                    title = e.Argument
                     If Not IsDBNull(title) Then
                         ' The cell holds only a file name, which is appended to a fixed base
                         ' address. A null or empty name shows the placeholder without any
                         ' download.
                         If title <> "" Then
-                            Dim client As New System.Net.WebClient
-                            tImage = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(client.DownloadData("https://raw.githubusercontent.com/ObveNia/Taltevel/master/Images/" & title.ToString)))
+                            Using client As New System.Net.WebClient
+                                tImage = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(client.DownloadData("https://raw.githubusercontent.com/ObveNia/Taltevel/master/Images/" & title.ToString)))
+                            End Using
                         Else
                             tImage = My.Resources.StockEmpty
                         End If

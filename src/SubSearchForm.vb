@@ -13,7 +13,7 @@ Public Class SubSearchForm
             If DateCheckBox.Checked Then
                 ' The range covers whole days, from midnight on the start date to 23:59:59 on the
                 ' end date.
-                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & filter & "Date >= #" & DateFromTextBox.Value.ToString("yyyy/MM/dd") & " 00:00:00# and Date <= #" & DateToTextBox.Value.ToString("yyyy/MM/dd") & " 23:59:59#"
+                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & filter & "Date >= #" & DateFromTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 00:00:00# and Date <= #" & DateToTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 23:59:59#"
                 filter = " and "
             End If
             If Not DescriptionTextBox.Text = "" Then
@@ -22,8 +22,9 @@ Public Class SubSearchForm
                 filter = " and "
             End If
         Catch ex As Exception
-            ' Any error leaves the list unfiltered.
+            ' Any error leaves the list unfiltered and is reported.
             SubRecommendationsForm.SubRecommendationsBindingSource.RemoveFilter()
+            Errormsg(ex, sender, Me)
         End Try
     End Sub
 

@@ -5,7 +5,7 @@ Public Class HistoryTests
         Db.Empty()
         NewUser("admin", "Secret#2026a", True, True)
         NewMain("Closed Alpha", False, buy:=10D, closeRatio:=12.5D, opened:=#1/5/2026 9:00:00 AM#)
-        NewMain("Closed Beta", False, buy:=40D, closeRatio:=-5D, opened:=#2/5/2026 9:00:00 AM#)
+        NewMain("Closed Beta", False, buy:=40D, closeRatio:=-5D, xAge:="Medium-Age", opened:=#2/5/2026 9:00:00 AM#)
         NewMain("Still Open", True)
         LogInTests.LogInAs("admin", "Secret#2026a")
         App.Forms.MainForm.MainFormHistoryForm.PerformClick()
@@ -70,6 +70,10 @@ Public Class HistoryTests
         search.OpenDateCheckBox.Checked = True
         search.OpenDateFromTextBox.Value = #2/1/2026#
         search.OpenDateToTextBox.Value = #2/28/2026#
+        expect("Closed Beta")
+        InCulture("ar-SA", Sub() expect("Closed Beta"))
+        search.OpenDateCheckBox.Checked = False
+        search.XAgeComboBox.Text = "Medium-Age"
         expect("Closed Beta")
         search.ClosePriceToTextBox.Text = "20"
         expect("")

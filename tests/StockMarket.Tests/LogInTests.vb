@@ -66,6 +66,7 @@ Public Class LogInTests
     Public Sub SavedPasswordIsFilledInAtNextStart()
         NewUser("saver", "Secret#2026a", True, False)
         LogInAs("saver", "Secret#2026a", save:=True)
+        Check(Not My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\StockMarket", "Password", "").ToString.Contains("Secret#2026a"), "password not stored as plain text")
         UI.CloseAll()
         App.Forms.LogIn.Show()
         Same("saver", App.Forms.LogIn.UserNameText.Text, "user name")

@@ -105,6 +105,8 @@ Public Class NotesTests
         search.DateToTextBox.Value = #3/31/2026#
         search.SubSearchButton.PerformClick()
         Same("Target raised", Listed(), "date range")
+        InCulture("ar-SA", Sub() search.SubSearchButton.PerformClick())
+        Same("Target raised", Listed(), "date range on a machine set to Arabic (Saudi Arabia)")
         search.DateFromTextBox.Value = #3/1/2026#
         search.DescriptionTextBox.Text = "below"
         search.SubSearchButton.PerformClick()

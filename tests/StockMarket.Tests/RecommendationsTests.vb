@@ -114,6 +114,25 @@ Public Class RecommendationsTests
         Same("Maaden", HistoryTests.Listed(), "history")
     End Sub
 
+    Public Sub EditOfAnOpenOneTakesEmptyCloseBoxes()
+        NewMain("Maaden", True, buy:=20D, current:=22D)
+        Dim main As StockMarket.MainForm = OpenMain()
+        SelectRow(main.MainRecommendationsDataGridView, main.MainRecommendationsName.Name, "Maaden")
+        main.MainFormEditButton.PerformClick()
+        Pump()
+        Dim edit As StockMarket.EditMainRecommendationsForm = App.Forms.EditMainRecommendationsForm
+        edit.CurrentPriceTextBox.Text = "24"
+        edit.ClosePriceTextBox.Text = ""
+        edit.CloseChangeRatioTextBox.Text = ""
+        edit.AddButton.PerformClick()
+        Pump()
+        Same(0, Messages.Count, "no error")
+        Check(edit.IsDisposed, "edit form closed")
+        Dim row As DataRow = Stored(True).Single()
+        Same(24D, row("CurrentPrice"), "current price")
+        Same(0D, row("ClosePrice"), "no close price")
+    End Sub
+
     Public Sub EditOrDeleteWithNoRowSelectedAsksForOne()
         Dim main As StockMarket.MainForm = OpenMain()
         main.MainFormEditButton.PerformClick()
@@ -175,6 +194,7 @@ Public Class RecommendationsTests
         search.ChangeRatioToTextBox.Text = ""
         search.ToTextBox.Value = #2/10/2026#
         expect("Alpha Steel")
+        InCulture("ar-SA", Sub() expect("Alpha Steel"))
         search.OpenDateCheckBox.Checked = False
         search.CurrentPriceToTextBox.Text = "31"
         expect("Beta Steel")
@@ -187,7 +207,7 @@ Public Class RecommendationsTests
         search.TargetToTextBox.Text = ""
         search.PPToTextBox.Text = ""
         search.NameTextBox.Text = ""
-        expect("Alpha Bank,Alpha Steel,Beta Steel")
+        expect("Alpha Steel,Beta Steel")
         search.XAgeComboBox.Text = "Short-Age "
         expect("Alpha Bank")
         search.XAgeComboBox.SelectedIndex = -1

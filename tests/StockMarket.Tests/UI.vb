@@ -60,6 +60,17 @@ Module UI
         FileChoice = Nothing
     End Sub
 
+    ''' <summary>Runs the action with the culture of that name, as on a machine set to it.</summary>
+    Public Sub InCulture(name As String, action As Action)
+        Dim was As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = was
+        End Try
+    End Sub
+
     Public Sub Check(condition As Boolean, what As String)
         If Not condition Then Throw New Exception("Check failed: " & what)
     End Sub

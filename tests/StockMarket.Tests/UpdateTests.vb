@@ -148,5 +148,9 @@ Public Class UpdateTests
         LogInTests.LogInAs("admin", "Secret#2026a")
         App.Forms.MainForm.CheckForUpdatesToolStripMenuItem.PerformClick()
         Same("Update information: You have the latest version", LastMessage(), "main window")
+        IO.File.WriteAllText(IO.Path.Combine(Site, "Version"), "0.12.0.0")
+        Messages.Clear()
+        App.Forms.MainForm.CheckForUpdatesToolStripMenuItem.PerformClick()
+        Same("Update information: You have the latest version", LastMessage(), "an older version on the server")
     End Sub
 End Class
