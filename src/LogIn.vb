@@ -142,17 +142,17 @@ Public Class LogIn
             If My.Computer.Network.IsAvailable Then
 
 
-                Dim reqGAE As HttpWebRequest = WebRequest.Create("https://updates.example/Version")
-                Dim resGAE As HttpWebResponse = reqGAE.GetResponse()
-                Dim sr As New StreamReader(resGAE.GetResponseStream())
+                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/Version")
+                Dim response As HttpWebResponse = request.GetResponse()
+                Dim sr As New StreamReader(response.GetResponseStream())
                 Dim vers As String
-                Dim learsdemos As Version
+                Dim newversion As Version
                 vers = sr.ReadToEnd()
                 sr.Close()
-                learsdemos = New Version(vers)
+                newversion = New Version(vers)
                 Dim thisversion As New Version(Application.ProductVersion)
 
-                If learsdemos > thisversion Then
+                If newversion > thisversion Then
 
                     updateform.ShowDialog()
                 Else

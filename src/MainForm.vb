@@ -207,11 +207,11 @@ Public Class MainForm
                 Dim webrequest As System.Net.HttpWebRequest = System.Net.WebRequest.Create("https://updates.example/stockapp/Version")
                 Dim webresponse As System.Net.HttpWebResponse = webrequest.GetResponse
                 Dim strmreader As New IO.StreamReader(webresponse.GetResponseStream)
-                Dim mytextbox As String = strmreader.ReadToEnd
+                Dim versiontext As String = strmreader.ReadToEnd
                 strmreader.Close()
-                Dim rtext As New Version(mytextbox)
-                Dim ctext As New Version(Application.ProductVersion)
-                If rtext > ctext Then
+                Dim newversion As New Version(versiontext)
+                Dim thisversion As New Version(Application.ProductVersion)
+                If newversion > thisversion Then
                     updateform.ShowDialog()
                 Else
                     MsgBox("You have the latest version", MsgBoxStyle.Information, "Update information")
