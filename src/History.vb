@@ -74,8 +74,8 @@ Public Class History
                         ' The ID comes from the hidden ID column of the current row only, so one
                         ' record is deleted even when several rows are selected. An ID beyond the
                         ' Integer range fails in CInt and is reported by the Catch.
-                        Dim x As Long = CLng(MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumnH.Name).Value)
-                        MainRecommendationsTableAdapter.DeleteMainRecommendations(StockMarketDataSet.MainRecommendations, CInt(x), False)
+                        Dim ID As Long = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumnH.Name).Value
+                        MainRecommendationsTableAdapter.DeleteMainRecommendations(StockMarketDataSet.MainRecommendations, CInt(ID), False)
                     End If
                 Else
                     MsgBox("Please Select at least one cell or one row!", MsgBoxStyle.Critical, "Missing input")
@@ -96,7 +96,7 @@ Public Class History
                 ' would reverse that.
                 EditMainRecommendationsForm.Show()
                 EditMainRecommendationsForm.Tag = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumnH.Name).Value
-                EditMainRecommendationsForm.NameTextBox.Text = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHName.Name).Value)
+                EditMainRecommendationsForm.NameTextBox.Text = MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHName.Name).Value
                 Dim state As String = "Open"
                 ' A closed row (State False) shows "Close"; any other value leaves "Open".
                 If MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHState.Name).Value = False Then
@@ -105,21 +105,21 @@ Public Class History
                 EditMainRecommendationsForm.StateComboBox.Text = state
                 ' OpenDate fills both the date and time boxes from the same value. An empty cell
                 ' here throws, and the Catch reports it after the edit form is already open.
-                EditMainRecommendationsForm.OpenDateTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value))
-                EditMainRecommendationsForm.TimeTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value))
-                EditMainRecommendationsForm.PurchasePriceTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHPurchasePrice.Name).Value))
-                EditMainRecommendationsForm.ChangeRatioTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHChangeRatio.Name).Value))
-                EditMainRecommendationsForm.StopLossTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHStopLoss.Name).Value))
+                EditMainRecommendationsForm.OpenDateTextBox.Value = Date.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value)
+                EditMainRecommendationsForm.TimeTextBox.Value = Date.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHOpenDate.Name).Value)
+                EditMainRecommendationsForm.PurchasePriceTextBox.Text = Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHPurchasePrice.Name).Value)
+                EditMainRecommendationsForm.ChangeRatioTextBox.Text = Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHChangeRatio.Name).Value)
+                EditMainRecommendationsForm.StopLossTextBox.Text = Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHStopLoss.Name).Value)
                 ' Hidden columns still hold their bound values, and cells are found by column
                 ' Name, so hidden fields such as CurrentPrice are still read.
-                EditMainRecommendationsForm.CurrentPriceTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCurrentPrice.Name).Value))
-                EditMainRecommendationsForm.CloseChangeRatioTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseChangeRatio.Name).Value))
-                EditMainRecommendationsForm.ClosePriceTextBox.Text = Decimal.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHClosePrice.Name).Value))
-                EditMainRecommendationsForm.CloseDateTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value))
-                EditMainRecommendationsForm.CloseTimeTextBox.Value = Date.Parse(CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value))
-                EditMainRecommendationsForm.MainImageText = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHImage.Name).Value)
-                EditMainRecommendationsForm.TargetTextBox.Text = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(TargetMainRecommendation.Name).Value)
-                EditMainRecommendationsForm.XAgeComboBox.Text = CStr(MainRecommendationsDataGridView.CurrentRow.Cells(XAgeMainRecommendation.Name).Value)
+                EditMainRecommendationsForm.CurrentPriceTextBox.Text = Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCurrentPrice.Name).Value)
+                EditMainRecommendationsForm.CloseChangeRatioTextBox.Text = Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseChangeRatio.Name).Value)
+                EditMainRecommendationsForm.ClosePriceTextBox.Text = Decimal.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHClosePrice.Name).Value)
+                EditMainRecommendationsForm.CloseDateTextBox.Value = Date.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value)
+                EditMainRecommendationsForm.CloseTimeTextBox.Value = Date.Parse(MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHCloseDate.Name).Value)
+                EditMainRecommendationsForm.MainImageText = MainRecommendationsDataGridView.CurrentRow.Cells(MainRecommendationsHImage.Name).Value
+                EditMainRecommendationsForm.TargetTextBox.Text = MainRecommendationsDataGridView.CurrentRow.Cells(TargetMainRecommendation.Name).Value
+                EditMainRecommendationsForm.XAgeComboBox.Text = MainRecommendationsDataGridView.CurrentRow.Cells(XAgeMainRecommendation.Name).Value
 
             Else
                 MsgBox("Please Select at least one cell or one row!", MsgBoxStyle.Critical, "Missing input")

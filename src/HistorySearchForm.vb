@@ -35,11 +35,11 @@ Public Class HistorySearchForm
             If StateTextBox.Text <> "" Then
                 ' The state box is editable, so any text other than exactly "Close" filters on
                 ' True.
-                Dim x As String = "True"
+                Dim state As String = "True"
                 If StateTextBox.Text = "Close" Then
-                    x = "False"
+                    state = "False"
                 End If
-                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "State = '" & x & "'"
+                History.MainRecommendationsBindingSource.Filter = History.MainRecommendationsBindingSource.Filter & ANDOR & "State = '" & state & "'"
                 ANDOR = " and "
             End If
             ' A range is applied only when both ends are filled. The From boxes start at "0", so

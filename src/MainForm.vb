@@ -156,8 +156,8 @@ Public Class MainForm
                     If MessageBox.Show("Are You Sure You Want to Delete This Data?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
                         ' Only the current row's ID is passed, so one record is deleted per
                         ' confirmation.
-                        Dim IDs As Long = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumn.Name).Value
-                        Me.MainRecommendationsTableAdapter.DeleteMainRecommendations(StockMarketDataSet.MainRecommendations, IDs, True)
+                        Dim ID As Long = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumn.Name).Value
+                        Me.MainRecommendationsTableAdapter.DeleteMainRecommendations(StockMarketDataSet.MainRecommendations, ID, True)
                     End If
                 Else
                     MsgBox("Please Select at least one cell or one row!", MsgBoxStyle.Critical, "Missing input")
@@ -378,13 +378,13 @@ Public Class MainForm
         Try
             If My.Computer.Network.IsAvailable = True Then
                 If MainRecommendationsDataGridView.SelectedRows.Count > 0 Or MainRecommendationsDataGridView.SelectedCells.Count > 0 Then
-                    Dim IDs As Long = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumn.Name).Value
+                    Dim ID As Long = MainRecommendationsDataGridView.CurrentRow.Cells(MainIDColumn.Name).Value
                     If OpenFileDialogImages.ShowDialog = Windows.Forms.DialogResult.OK Then
                         ' Only the file name is stored, not the folder path; the image download
                         ' uses that name.
                         Dim imgname As String = IO.Path.GetFileName(OpenFileDialogImages.FileName)
                         If imgname <> "" Then
-                            Me.MainRecommendationsTableAdapter.ChangeImage(StockMarketDataSet.MainRecommendations, IDs, imgname, True)
+                            Me.MainRecommendationsTableAdapter.ChangeImage(StockMarketDataSet.MainRecommendations, ID, imgname, True)
                         Else
                             MsgBox("Invalid image name", MsgBoxStyle.Critical, "Inavlid Input")
 
