@@ -12,7 +12,6 @@ Module ErrorModule
 
     Public Sub errorcapture(ByVal frm As Form)
         Try
-            Dim r As Rectangle = Screen.PrimaryScreen.Bounds
             Dim bm As New Bitmap(frm.Width, frm.Height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
             Dim g As Graphics = Graphics.FromImage(bm)
             ' Copies the screen area under the form, so anything overlapping it is captured too.

@@ -95,8 +95,7 @@ Public Class SubRecommendationsForm
         Try
             If My.Computer.Network.IsAvailable Then
                 If SubRecommendationsDataGridView.SelectedRows.Count > 0 Or SubRecommendationsDataGridView.SelectedCells.Count > 0 Then
-                    Dim yep = MessageBox.Show("Are You Sure You Want to Delete This Data?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-                    If yep = Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("Are You Sure You Want to Delete This Data?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
                         Dim recordID As Long
                         recordID = SubRecommendationsDataGridView.CurrentRow.Cells(SubID.Name).Value
                         SubRecommendationsTableAdapter.DeleteSubrecommendations(StockMarketDataSet.SubRecommendations, recordID, Nothing)
@@ -141,15 +140,15 @@ Public Class SubRecommendationsForm
         Try
             If My.Computer.Network.IsAvailable Then
                 If e.Argument IsNot Nothing Then
-                    Dim title As Object
-                    title = e.Argument
-                    If Not IsDBNull(title) Then
+                    Dim img As Object
+                    img = e.Argument
+                    If Not IsDBNull(img) Then
                         ' The cell holds only a file name, which is appended to a fixed base
                         ' address. A null or empty name shows the placeholder without any
                         ' download.
-                        If title <> "" Then
+                        If img <> "" Then
                             Using client As New System.Net.WebClient
-                                tImage = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(client.DownloadData("https://raw.githubusercontent.com/ObveNia/Taltevel/master/Images/" & title.ToString)))
+                                tImage = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(client.DownloadData("https://raw.githubusercontent.com/ObveNia/Taltevel/master/Images/" & img.ToString)))
                             End Using
                         Else
                             tImage = My.Resources.StockEmpty
