@@ -25,13 +25,13 @@ Partial Class SubSearchForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SubSearchForm))
         Me.DateToLabel = New System.Windows.Forms.Label()
         Me.DateFromLabel = New System.Windows.Forms.Label()
-        Me.SearchButton = New System.Windows.Forms.Button()
+        Me.ClearButton = New System.Windows.Forms.Button()
         Me.DateFromTextBox = New System.Windows.Forms.DateTimePicker()
         Me.DateToTextBox = New System.Windows.Forms.DateTimePicker()
         Me.DateGroupBox = New System.Windows.Forms.GroupBox()
         Me.DateCheckBox = New System.Windows.Forms.CheckBox()
         Me.DescriptionTextBox = New System.Windows.Forms.TextBox()
-        Me.DecriptionLabel = New System.Windows.Forms.Label()
+        Me.DescriptionLabel = New System.Windows.Forms.Label()
         Me.SubSearchButton = New System.Windows.Forms.Button()
         Me.DateGroupBox.SuspendLayout()
         Me.SuspendLayout()
@@ -58,18 +58,18 @@ Partial Class SubSearchForm
         Me.DateFromLabel.TabIndex = 8
         Me.DateFromLabel.Text = "From:"
         '
-        'SearchButton
+        'ClearButton
         '
-        Me.SearchButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer))
-        Me.SearchButton.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.SearchButton.Font = New System.Drawing.Font("Sitka Text", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchButton.ForeColor = System.Drawing.Color.Red
-        Me.SearchButton.Location = New System.Drawing.Point(0, 203)
-        Me.SearchButton.Name = "SearchButton"
-        Me.SearchButton.Size = New System.Drawing.Size(408, 38)
-        Me.SearchButton.TabIndex = 6
-        Me.SearchButton.Text = "Clear"
-        Me.SearchButton.UseVisualStyleBackColor = False
+        Me.ClearButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer))
+        Me.ClearButton.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ClearButton.Font = New System.Drawing.Font("Sitka Text", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearButton.ForeColor = System.Drawing.Color.Red
+        Me.ClearButton.Location = New System.Drawing.Point(0, 203)
+        Me.ClearButton.Name = "ClearButton"
+        Me.ClearButton.Size = New System.Drawing.Size(408, 38)
+        Me.ClearButton.TabIndex = 6
+        Me.ClearButton.Text = "Clear"
+        Me.ClearButton.UseVisualStyleBackColor = False
         '
         'DateFromTextBox
         '
@@ -124,16 +124,16 @@ Partial Class SubSearchForm
         Me.DescriptionTextBox.Size = New System.Drawing.Size(224, 28)
         Me.DescriptionTextBox.TabIndex = 4
         '
-        'DecriptionLabel
+        'DescriptionLabel
         '
-        Me.DecriptionLabel.AutoSize = True
-        Me.DecriptionLabel.Font = New System.Drawing.Font("Sitka Text", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DecriptionLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(151, Byte), Integer))
-        Me.DecriptionLabel.Location = New System.Drawing.Point(14, 127)
-        Me.DecriptionLabel.Name = "DecriptionLabel"
-        Me.DecriptionLabel.Size = New System.Drawing.Size(109, 23)
-        Me.DecriptionLabel.TabIndex = 19
-        Me.DecriptionLabel.Text = "Description:"
+        Me.DescriptionLabel.AutoSize = True
+        Me.DescriptionLabel.Font = New System.Drawing.Font("Sitka Text", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DescriptionLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(151, Byte), Integer))
+        Me.DescriptionLabel.Location = New System.Drawing.Point(14, 127)
+        Me.DescriptionLabel.Name = "DescriptionLabel"
+        Me.DescriptionLabel.Size = New System.Drawing.Size(109, 23)
+        Me.DescriptionLabel.TabIndex = 19
+        Me.DescriptionLabel.Text = "Description:"
         '
         'SubSearchButton
         '
@@ -157,9 +157,9 @@ Partial Class SubSearchForm
         Me.ClientSize = New System.Drawing.Size(408, 241)
         Me.Controls.Add(Me.SubSearchButton)
         Me.Controls.Add(Me.DescriptionTextBox)
-        Me.Controls.Add(Me.DecriptionLabel)
+        Me.Controls.Add(Me.DescriptionLabel)
         Me.Controls.Add(Me.DateGroupBox)
-        Me.Controls.Add(Me.SearchButton)
+        Me.Controls.Add(Me.ClearButton)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MinimizeBox = False
         Me.Name = "SubSearchForm"
@@ -172,12 +172,12 @@ Partial Class SubSearchForm
     End Sub
     Friend WithEvents DateToLabel As System.Windows.Forms.Label
     Friend WithEvents DateFromLabel As System.Windows.Forms.Label
-    Friend WithEvents SearchButton As System.Windows.Forms.Button
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
     Friend WithEvents DateFromTextBox As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateToTextBox As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents DescriptionTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents DecriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
     Friend WithEvents SubSearchButton As System.Windows.Forms.Button
     Friend WithEvents DateCheckBox As System.Windows.Forms.CheckBox
 End Class

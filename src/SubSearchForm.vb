@@ -1,25 +1,25 @@
 Public Class SubSearchForm
 
-    Private Sub SearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchButton.Click
+    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         SubRecommendationsForm.SubRecommendationsBindingSource.RemoveFilter()
     End Sub
 
     Private Sub SubSearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubSearchButton.Click
         Try
-            Dim filter As String = ""
-            ' Each search starts unfiltered. Clauses are appended to Filter, and filter is ""
-            ' before the first clause and " and " after it.
+            Dim CombinedAndCommand As String = ""
+            ' Each search starts unfiltered. Clauses are appended to Filter, and CombinedAndCommand is
+            ' "" before the first clause and " and " after it.
             SubRecommendationsForm.SubRecommendationsBindingSource.RemoveFilter()
             If DateCheckBox.Checked Then
                 ' The range covers whole days, from midnight on the start date to 23:59:59 on the
                 ' end date.
-                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & filter & "Date >= #" & DateFromTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 00:00:00# and Date <= #" & DateToTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 23:59:59#"
-                filter = " and "
+                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & CombinedAndCommand & "Date >= #" & DateFromTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 00:00:00# and Date <= #" & DateToTextBox.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture) & " 23:59:59#"
+                CombinedAndCommand = " and "
             End If
             If Not DescriptionTextBox.Text = "" Then
                 ' Doubling single quotes keeps the typed text inside the quoted literal.
-                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & filter & "Description like '%" & DescriptionTextBox.Text.Replace("'", "''") & "%'"
-                filter = " and "
+                SubRecommendationsForm.SubRecommendationsBindingSource.Filter = SubRecommendationsForm.SubRecommendationsBindingSource.Filter & CombinedAndCommand & "Description like '%" & DescriptionTextBox.Text.Replace("'", "''") & "%'"
+                CombinedAndCommand = " and "
             End If
         Catch ex As Exception
             ' Any error leaves the list unfiltered and is reported.
@@ -44,18 +44,18 @@ Public Class SubSearchForm
         DateCheckBox.Text = "Search With Date"
         DateFromLabel.Text = "From:"
         DateToLabel.Text = "To:"
-        DecriptionLabel.Text = "Description:"
+        DescriptionLabel.Text = "Description:"
         SubSearchButton.Text = "Search"
-        SearchButton.Text = "Clear"
+        ClearButton.Text = "Clear"
     End Sub
 
     Sub ArabicLanguage()
         DateCheckBox.Text = "بحث بالتاريخ"
         DateFromLabel.Text = "من"
         DateToLabel.Text = "الى"
-        DecriptionLabel.Text = "الوصف"
+        DescriptionLabel.Text = "الوصف"
         SubSearchButton.Text = "بحث"
-        SearchButton.Text = "الغاء"
+        ClearButton.Text = "الغاء"
     End Sub
 
 End Class

@@ -99,7 +99,7 @@ Public Class NotesTests
     Public Sub SearchByDateRangeAndDescriptionThenClear()
         OpenNotes("First").SubSearchButton.PerformClick()
         Dim search As StockMarket.SubSearchForm = App.Forms.SubSearchForm
-        Same("Description:", search.DecriptionLabel.Text, "caption")
+        Same("Description:", search.DescriptionLabel.Text, "caption")
         search.DateCheckBox.Checked = True
         search.DateFromTextBox.Value = #3/9/2026#
         search.DateToTextBox.Value = #3/31/2026#
@@ -115,7 +115,7 @@ Public Class NotesTests
         search.DescriptionTextBox.Text = "raised"
         search.SubSearchButton.PerformClick()
         Same("Target raised", Listed(), "description only")
-        search.SearchButton.PerformClick()
+        search.ClearButton.PerformClick()
         Same("Buy more below 9,Target raised", Listed(), "after Clear")
     End Sub
 
