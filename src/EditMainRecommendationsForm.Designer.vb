@@ -37,7 +37,7 @@ Partial Class EditMainRecommendationsForm
         Me.StopLossTextBox = New System.Windows.Forms.TextBox()
         Me.CurrentPriceTextBox = New System.Windows.Forms.TextBox()
         Me.ChangeRatioTextBox = New System.Windows.Forms.TextBox()
-        Me.AddButton = New System.Windows.Forms.Button()
+        Me.EditButton = New System.Windows.Forms.Button()
         Me.StateLabel = New System.Windows.Forms.Label()
         Me.StateComboBox = New System.Windows.Forms.ComboBox()
         Me.CloseTimeTextBox = New System.Windows.Forms.DateTimePicker()
@@ -193,18 +193,18 @@ Partial Class EditMainRecommendationsForm
         Me.ChangeRatioTextBox.TabIndex = 8
         Me.ChangeRatioTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'AddButton
+        'EditButton
         '
-        Me.AddButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer))
-        Me.AddButton.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.AddButton.Font = New System.Drawing.Font("Sitka Text", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(151, Byte), Integer))
-        Me.AddButton.Location = New System.Drawing.Point(0, 359)
-        Me.AddButton.Name = "AddButton"
-        Me.AddButton.Size = New System.Drawing.Size(950, 44)
-        Me.AddButton.TabIndex = 14
-        Me.AddButton.Text = "Edit"
-        Me.AddButton.UseVisualStyleBackColor = False
+        Me.EditButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer), CType(CType(107, Byte), Integer))
+        Me.EditButton.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.EditButton.Font = New System.Drawing.Font("Sitka Text", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EditButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(151, Byte), Integer))
+        Me.EditButton.Location = New System.Drawing.Point(0, 359)
+        Me.EditButton.Name = "EditButton"
+        Me.EditButton.Size = New System.Drawing.Size(950, 44)
+        Me.EditButton.TabIndex = 14
+        Me.EditButton.Text = "Edit"
+        Me.EditButton.UseVisualStyleBackColor = False
         '
         'StateLabel
         '
@@ -371,7 +371,7 @@ Partial Class EditMainRecommendationsForm
         Me.Controls.Add(Me.CloseDateLabel)
         Me.Controls.Add(Me.StateComboBox)
         Me.Controls.Add(Me.StateLabel)
-        Me.Controls.Add(Me.AddButton)
+        Me.Controls.Add(Me.EditButton)
         Me.Controls.Add(Me.ChangeRatioTextBox)
         Me.Controls.Add(Me.CurrentPriceTextBox)
         Me.Controls.Add(Me.StopLossTextBox)
@@ -409,7 +409,7 @@ Partial Class EditMainRecommendationsForm
     Friend WithEvents StopLossTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CurrentPriceTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ChangeRatioTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents AddButton As System.Windows.Forms.Button
+    Friend WithEvents EditButton As System.Windows.Forms.Button
     Friend WithEvents StateLabel As System.Windows.Forms.Label
     Friend WithEvents StateComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents CloseTimeTextBox As System.Windows.Forms.DateTimePicker

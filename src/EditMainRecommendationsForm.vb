@@ -6,7 +6,7 @@ Public Class EditMainRecommendationsForm
         If (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then e.Handled = True
         If (Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 46) Then e.Handled = False
     End Sub
-    Private Sub AddButton_Click(sender As System.Object, e As System.EventArgs) Handles AddButton.Click
+    Private Sub EditButton_Click(sender As System.Object, e As System.EventArgs) Handles EditButton.Click
         Try
 
 
@@ -70,7 +70,7 @@ Public Class EditMainRecommendationsForm
         End Try
     End Sub
 
-    Private Sub SellPriceTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles PurchasePriceTextBox.TextChanged, StopLossTextBox.TextChanged, CurrentPriceTextBox.TextChanged
+    Private Sub CurrentPriceTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles PurchasePriceTextBox.TextChanged, StopLossTextBox.TextChanged, CurrentPriceTextBox.TextChanged
         Try
 
 
@@ -107,7 +107,7 @@ Public Class EditMainRecommendationsForm
         ClosePriceLabel.Text = "Close Price"
         TargetLabel.Text = "Target"
         XAgeLabel.Text = "X-Age"
-        AddButton.Text = "Edit"
+        EditButton.Text = "Edit"
     End Sub
     Sub ArabicLanguage()
         NameLabel.Text = "الاسم"
@@ -124,6 +124,6 @@ Public Class EditMainRecommendationsForm
         ClosePriceLabel.Text = "سعر الاغلاق"
         TargetLabel.Text = "هدف"
         XAgeLabel.Text = "نوع التوصية"
-        AddButton.Text = "تعديل"
+        EditButton.Text = "تعديل"
     End Sub
 End Class

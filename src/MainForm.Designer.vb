@@ -57,7 +57,7 @@ Partial Class MainForm
         Me.MainFormDeleteButton = New System.Windows.Forms.ToolStripButton()
         Me.MainFormEditButton = New System.Windows.Forms.ToolStripButton()
         Me.MainFormSearchButton = New System.Windows.Forms.ToolStripButton()
-        Me.MainFormHistoryForm = New System.Windows.Forms.ToolStripButton()
+        Me.MainFormHistoryButton = New System.Windows.Forms.ToolStripButton()
         Me.StatisticsButton = New System.Windows.Forms.ToolStripButton()
         Me.ReloadButton = New System.Windows.Forms.ToolStripButton()
         Me.ChangeMainImage = New System.Windows.Forms.ToolStripButton()
@@ -99,7 +99,7 @@ Partial Class MainForm
         Me.MainRecommendationsBindingNavigator.ContextMenuStrip = Me.MainContextMenuStrip
         Me.MainRecommendationsBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.MainRecommendationsBindingNavigator.DeleteItem = Nothing
-        Me.MainRecommendationsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.MainFormAddButton, Me.MainFormDeleteButton, Me.MainFormEditButton, Me.MainFormSearchButton, Me.MainFormHistoryForm, Me.StatisticsButton, Me.ReloadButton, Me.ChangeMainImage})
+        Me.MainRecommendationsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.MainFormAddButton, Me.MainFormDeleteButton, Me.MainFormEditButton, Me.MainFormSearchButton, Me.MainFormHistoryButton, Me.StatisticsButton, Me.ReloadButton, Me.ChangeMainImage})
         Me.MainRecommendationsBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.MainRecommendationsBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.MainRecommendationsBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -284,14 +284,14 @@ Partial Class MainForm
         Me.MainFormSearchButton.Size = New System.Drawing.Size(23, 22)
         Me.MainFormSearchButton.Text = "Search"
         '
-        'MainFormHistoryForm
+        'MainFormHistoryButton
         '
-        Me.MainFormHistoryForm.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.MainFormHistoryForm.Image = CType(resources.GetObject("MainFormHistoryForm.Image"), System.Drawing.Image)
-        Me.MainFormHistoryForm.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.MainFormHistoryForm.Name = "MainFormHistoryForm"
-        Me.MainFormHistoryForm.Size = New System.Drawing.Size(23, 22)
-        Me.MainFormHistoryForm.Text = "History"
+        Me.MainFormHistoryButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.MainFormHistoryButton.Image = CType(resources.GetObject("MainFormHistoryButton.Image"), System.Drawing.Image)
+        Me.MainFormHistoryButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.MainFormHistoryButton.Name = "MainFormHistoryButton"
+        Me.MainFormHistoryButton.Size = New System.Drawing.Size(23, 22)
+        Me.MainFormHistoryButton.Text = "History"
         '
         'StatisticsButton
         '
@@ -608,7 +608,7 @@ Partial Class MainForm
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents MainFormSearchButton As ToolStripButton
     Friend WithEvents MainFormEditButton As ToolStripButton
-    Friend WithEvents MainFormHistoryForm As ToolStripButton
+    Friend WithEvents MainFormHistoryButton As ToolStripButton
     Friend WithEvents MainContextMenuStrip As ContextMenuStrip
     Friend WithEvents ChangeLanguageToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CheckForUpdatesToolStripMenuItem As ToolStripMenuItem

@@ -14,7 +14,7 @@ Public Class MainForm
                 Me.MainRecommendationsTableAdapter.RetreiveDataMainRecommendations(StockMarketDataSet.MainRecommendations, True)
                 MainFormAddButton.Enabled = userrole
                 MainFormEditButton.Enabled = userrole
-                MainFormHistoryForm.Enabled = True
+                MainFormHistoryButton.Enabled = True
                 MainFormSearchButton.Enabled = True
                 MainFormDeleteButton.Enabled = userrole
                 ChangeMainImage.Enabled = userrole
@@ -23,7 +23,7 @@ Public Class MainForm
             Else
                 MainFormAddButton.Enabled = False
                 MainFormEditButton.Enabled = False
-                MainFormHistoryForm.Enabled = False
+                MainFormHistoryButton.Enabled = False
                 MainFormSearchButton.Enabled = False
                 MainFormDeleteButton.Enabled = False
                 ChangeMainImage.Enabled = False
@@ -67,7 +67,7 @@ Public Class MainForm
         MainFormAddButton.Text = "Add New"
         MainFormEditButton.Text = "Edit"
         MainFormSearchButton.Text = "Search"
-        MainFormHistoryForm.Text = "History"
+        MainFormHistoryButton.Text = "History"
         MainFormDeleteButton.Text = "Delete"
 
     End Sub
@@ -85,7 +85,7 @@ Public Class MainForm
         MainFormAddButton.Text = "إضافة جديد"
         MainFormEditButton.Text = "تعديل"
         MainFormSearchButton.Text = "بحث"
-        MainFormHistoryForm.Text = "السجل"
+        MainFormHistoryButton.Text = "السجل"
         MainFormDeleteButton.Text = "الغاء"
     End Sub
     ''' <summary>
@@ -93,7 +93,7 @@ Public Class MainForm
     ''' leaves this unchanged, so the previously loaded image is shown again.
     ''' </summary>
     Dim tImage As Bitmap = My.Resources.StockEmpty
-    Private Sub MainFormHistoryForm_Click(sender As Object, e As EventArgs) Handles MainFormHistoryForm.Click
+    Private Sub MainFormHistoryButton_Click(sender As Object, e As EventArgs) Handles MainFormHistoryButton.Click
         History.Show()
     End Sub
 
@@ -291,13 +291,13 @@ Public Class MainForm
                 ' at load.
                 MainFormAddButton.Enabled = userrole
                 MainFormEditButton.Enabled = userrole
-                MainFormHistoryForm.Enabled = True
+                MainFormHistoryButton.Enabled = True
                 MainFormSearchButton.Enabled = True
                 MainFormDeleteButton.Enabled = userrole
             Else
                 MainFormAddButton.Enabled = False
                 MainFormEditButton.Enabled = False
-                MainFormHistoryForm.Enabled = False
+                MainFormHistoryButton.Enabled = False
                 MainFormSearchButton.Enabled = False
                 MainFormDeleteButton.Enabled = False
                 ' While the network is missing, this message appears again on every tick.
@@ -315,13 +315,13 @@ Public Class MainForm
                 Me.MainRecommendationsTableAdapter.RetreiveDataMainRecommendations(StockMarketDataSet.MainRecommendations, True)
                 MainFormAddButton.Enabled = userrole
                 MainFormEditButton.Enabled = userrole
-                MainFormHistoryForm.Enabled = True
+                MainFormHistoryButton.Enabled = True
                 MainFormSearchButton.Enabled = True
                 MainFormDeleteButton.Enabled = userrole
             Else
                 MainFormAddButton.Enabled = False
                 MainFormEditButton.Enabled = False
-                MainFormHistoryForm.Enabled = False
+                MainFormHistoryButton.Enabled = False
                 MainFormSearchButton.Enabled = False
                 MainFormDeleteButton.Enabled = False
                 MsgBox("Please Check Your Internet Connection", MsgBoxStyle.Critical, "Missing Network Connection")

@@ -8,7 +8,7 @@ Public Class HistoryTests
         NewMain("Closed Beta", False, buy:=40D, closeRatio:=-5D, xAge:="Medium-Age", opened:=#2/5/2026 9:00:00 AM#)
         NewMain("Still Open", True)
         LogInTests.LogInAs("admin", "Secret#2026a")
-        App.Forms.MainForm.MainFormHistoryForm.PerformClick()
+        App.Forms.MainForm.MainFormHistoryButton.PerformClick()
         Pump()
     End Sub
 
@@ -31,7 +31,7 @@ Public Class HistoryTests
         Same(#4/1/2026 11:00:00 AM#, edit.CloseDateTextBox.Value, "close date")
         Same(#1/5/2026 9:00:00 AM#, edit.OpenDateTextBox.Value, "open date")
         Same("Close", edit.StateComboBox.Text, "state of a closed row")
-        edit.AddButton.PerformClick()
+        edit.EditButton.PerformClick()
         Pump()
         Same(0, Messages.Count, "saved unchanged")
         Dim saved As DataRow = Stored(False).Single(Function(r) r("Name") = "Closed Alpha")

@@ -101,7 +101,7 @@ Public Class RecommendationsTests
         edit.CloseTimeTextBox.Value = #6/7/2026 3:00:00 PM#
         edit.ClosePriceTextBox.Text = "23"
         Same("15.00", edit.CloseChangeRatioTextBox.Text, "close change ratio computed")
-        edit.AddButton.PerformClick()
+        edit.EditButton.PerformClick()
         Pump()
         Check(edit.IsDisposed, "edit form closed")
         Same("Other", Listed(main), "closed one leaves the main list")
@@ -109,7 +109,7 @@ Public Class RecommendationsTests
         Same(#6/7/2026 3:00:00 PM#, closed("CloseDate"), "close date")
         Same(23D, closed("ClosePrice"), "close price")
         Same(15D, closed("CloseChangeRatio"), "close change ratio")
-        main.MainFormHistoryForm.PerformClick()
+        main.MainFormHistoryButton.PerformClick()
         Pump()
         Same("Maaden", HistoryTests.Listed(), "history")
     End Sub
@@ -124,7 +124,7 @@ Public Class RecommendationsTests
         edit.CurrentPriceTextBox.Text = "24"
         edit.ClosePriceTextBox.Text = ""
         edit.CloseChangeRatioTextBox.Text = ""
-        edit.AddButton.PerformClick()
+        edit.EditButton.PerformClick()
         Pump()
         Same(0, Messages.Count, "no error")
         Check(edit.IsDisposed, "edit form closed")
